@@ -50,6 +50,17 @@ Module Interfaccia
     End Sub
 
     ''' <summary>
+    ''' Adds the numbers one by one with AGGIUNGI, then presses CALCOLA.
+    ''' </summary>
+    Sub Calcola(ByVal numero As TextBox, ByVal aggiungi As Button, ByVal calcola As Button, ByVal ParamArray valori() As String)
+        For Each n As String In valori
+            numero.Text = n
+            aggiungi.PerformClick()
+        Next
+        calcola.PerformClick()
+    End Sub
+
+    ''' <summary>
     ''' Runs azione and returns the text of the message box it opens, which it then closes.
     ''' </summary>
     Function Messaggio(ByVal azione As Action) As String

@@ -33,11 +33,7 @@ Public Class NumeriPrimiTest
                 Assert.Equal("6", f.TB1.Text)
 
                 f.Button3.PerformClick()
-                f.txtNumero.Text = "8"
-                f.btnAggiungi.PerformClick()
-                f.txtNumero.Text = "9"
-                f.btnAggiungi.PerformClick()
-                f.btnCalcola.PerformClick()
+                Calcola(f.txtNumero, f.btnAggiungi, f.btnCalcola, "8", "9")
                 Assert.Equal("", f.TB2.Text)
                 Assert.Equal("1", f.TB1.Text)
             End Sub)
@@ -60,11 +56,7 @@ Public Class NumeriPrimiTest
 
                 ' 25 seeds 5 first: the primes that 6 and 4 add are sorted in before it.
                 f.Button3.PerformClick()
-                For Each n As String In {"25", "6", "4"}
-                    f.txtNumero.Text = n
-                    f.btnAggiungi.PerformClick()
-                Next
-                f.btnCalcola.PerformClick()
+                Calcola(f.txtNumero, f.btnAggiungi, f.btnCalcola, "25", "6", "4")
                 Assert.Equal("2^2 * 3^1 * 5^2", f.TB2.Text.TrimEnd())
                 Assert.Equal("300", f.TB1.Text)
             End Sub)
@@ -104,7 +96,7 @@ Public Class NumeriPrimiTest
                 Dim m As frmMenu = Menu()
                 m.Button2.PerformClick()
                 Dim d As frmMCD = MyProject.Forms.frmMCD
-                Riempi(d.txtNumero, d.btnAggiungi, d.btnCalcola)
+                Calcola(d.txtNumero, d.btnAggiungi, d.btnCalcola, "12", "18", "30")
                 Clic(d.lbNumeri, 1)
                 d.Button2.PerformClick()
                 Assert.Equal({"12", "30"}, d.lbNumeri.Items.Cast(Of Object).Select(Function(n) n.ToString))
@@ -119,7 +111,7 @@ Public Class NumeriPrimiTest
 
                 m.Button1.PerformClick()
                 Dim c As frmmcm = MyProject.Forms.frmmcm
-                Riempi(c.txtNumero, c.btnAggiungi, c.btnCalcola)
+                Calcola(c.txtNumero, c.btnAggiungi, c.btnCalcola, "12", "18", "30")
                 Clic(c.lbFattori, 0)
                 c.Button4.PerformClick()
                 Assert.Equal({"18", "30"}, c.lbNumeri.Items.Cast(Of Object).Select(Function(n) n.ToString))
@@ -130,14 +122,6 @@ Public Class NumeriPrimiTest
                 Assert.Equal(0, c.lbNumeri.Items.Count + c.lbFattori.Items.Count)
                 Assert.Equal("", c.TB1.Text & c.TB2.Text)
             End Sub)
-    End Sub
-
-    Private Sub Riempi(ByVal numero As TextBox, ByVal aggiungi As Button, ByVal calcola As Button)
-        For Each n As String In {"12", "18", "30"}
-            numero.Text = n
-            aggiungi.PerformClick()
-        Next
-        calcola.PerformClick()
     End Sub
 
     <Fact>

@@ -37,11 +37,7 @@ Public Class VoceTest
             Sub()
                 Menu().Button2.PerformClick()
                 Dim f As frmMCD = MyProject.Forms.frmMCD
-                For Each n As String In {"12", "18"}
-                    f.txtNumero.Text = n
-                    f.btnAggiungi.PerformClick()
-                Next
-                f.btnCalcola.PerformClick()
+                Calcola(f.txtNumero, f.btnAggiungi, f.btnCalcola, "12", "18")
                 Assert.Equal("-v it --stdin" & vbLf & "2 elevato alla 1  per  3 elevato alla 1", Ascolta(AddressOf f.Play2.PerformClick))
                 Assert.Equal("-v it --stdin" & vbLf & "6", Ascolta(AddressOf f.Play1.PerformClick))
                 f.txtNumero.Text = "25"
@@ -55,11 +51,7 @@ Public Class VoceTest
             Sub()
                 Menu().Button1.PerformClick()
                 Dim f As frmmcm = MyProject.Forms.frmmcm
-                For Each n As String In {"12", "18"}
-                    f.txtNumero.Text = n
-                    f.btnAggiungi.PerformClick()
-                Next
-                f.btnCalcola.PerformClick()
+                Calcola(f.txtNumero, f.btnAggiungi, f.btnCalcola, "12", "18")
                 Assert.Equal("-v it --stdin" & vbLf & "2 elevato alla 2  per  3 elevato alla 2", Ascolta(AddressOf f.Button5.PerformClick))
                 Assert.Equal("-v it --stdin" & vbLf & "36", Ascolta(AddressOf f.Button1.PerformClick))
                 f.txtNumero.Text = "25"
