@@ -119,9 +119,9 @@ Partial Friend Class frmEquivalenze
             c1 = 0
             ReDim ValEqui(lbUnita.Items.Count - 1) 'dimensiona l'array
             lbValori.SelectedIndex = cbUnita.SelectedIndex
-            ' Unlike the test above, CSng parses the original text under the current culture and
-            ' keeps single precision even though valore is a Double.
-            valore = CSng(txtValore.Text) 'converte il testo  del valore  in singolo
+            ' Like the test above, '.' and ',' are both the decimal point whatever the culture;
+            ' Single keeps single precision even though valore is a Double.
+            valore = Single.Parse(s, Globalization.CultureInfo.InvariantCulture) 'converte il testo  del valore  in singolo
             lbValori.SelectedItem = valore 'metto il valore sul posto giusto
             ValEqui(lbValori.SelectedIndex) = valore 'lo metto anche nell'array
 
@@ -640,7 +640,9 @@ L6:
             Case 0
                 col = Color.LightGreen
 
-                e.Graphics.FillRectangle(New SolidBrush(col), e.Bounds)
+                Using pennello As New SolidBrush(col)
+                    e.Graphics.FillRectangle(pennello, e.Bounds)
+                End Using
 
                 ' Row 1.
             Case 1
@@ -678,7 +680,9 @@ L6:
             Case 0
                 col = Color.LightGreen
 
-                e.Graphics.FillRectangle(New SolidBrush(col), e.Bounds)
+                Using pennello As New SolidBrush(col)
+                    e.Graphics.FillRectangle(pennello, e.Bounds)
+                End Using
 
                 ' Row 1.
             Case 1

@@ -17,7 +17,7 @@ Public Class frmMCD
     End Sub
 
     Sub Aggiungi()
-        Dim Numero As Long = 0
+        Dim Numero As Double = 0
         Dim n As Integer = 0
         Dim Testo As String = ""
         Dim txt As String = ""
@@ -29,12 +29,13 @@ Public Class frmMCD
             End If
         Next
 
-        Numero = Val(txtNumero.Text)
+        Numero = Val(txt)
 
         If Numero > 10000 Then
             MsgBox("Numeri non oltre il 10.000", MsgBoxStyle.Critical)
             Exit Sub
         End If
+        If Numero = 0 Then Exit Sub
 
         Me.lbNumeri.Items.Add(Numero)
         Me.txtNumero.Clear()
@@ -43,6 +44,7 @@ Public Class frmMCD
     Sub Azzera()
         Me.lbNumeri.Items.Clear()
         Me.lbFattori.Items.Clear()
+        Selezionato = -1
         Me.txtNumero.Focus()
         Me.TB1.Clear()
         Me.TB2.Clear()
@@ -57,13 +59,15 @@ Public Class frmMCD
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
         Try
             ' With nothing selected Selezionato is -1, RemoveAt throws and the click does nothing;
-            ' the reset stops a second click removing the next row.
+            ' the reset, even when lbFattori lacks the row before CALCOLA, stops a second click
+            ' removing the next row.
             Me.lbNumeri.Items.RemoveAt(Selezionato)
             Me.lbFattori.Items.RemoveAt(Selezionato)
-            Selezionato = -1
 
         Catch ex As Exception
 
+        Finally
+            Selezionato = -1
         End Try
     End Sub
 
@@ -116,7 +120,7 @@ Public Class frmMCD
             NumeriPrimi.esponenti(i) = NumeriPrimi.Ne(1, i)
             fre = fre & NumeriPrimi.Ne(0, i).ToString & "^" & NumeriPrimi.Ne(1, i).ToString & " * "
         Next
-        fre = Mid(fre, 1, Len(fre) - 3)
+        If fre <> "" Then fre = Mid(fre, 1, Len(fre) - 3)
         ' lbFattori gets one row per entry in lbNumeri order, so one index selects or removes
         ' both.
         lbFattori.Items.Add(fre)
@@ -152,7 +156,7 @@ Public Class frmMCD
                 End If
             Next
 
-            fre = Mid(fre, 1, Len(fre) - 3)
+            If fre <> "" Then fre = Mid(fre, 1, Len(fre) - 3)
             lbFattori.Items.Add(fre)
         Next
 
@@ -167,9 +171,9 @@ Public Class frmMCD
         Next
 
         Try
-            ' Drops the trailing "*". When no prime is shared, mot is empty, Mid throws, the catch
-            ' leaves mot empty and Risultato stays 1.
-            mot = Mid(mot, 1, Len(mot) - 2)
+            ' Drops the trailing " * ". When no prime is shared, mot is empty, Mid throws, the
+            ' catch leaves mot empty and Risultato stays 1.
+            mot = Mid(mot, 1, Len(mot) - 3)
         Catch ex As Exception
 
         End Try

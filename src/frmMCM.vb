@@ -19,7 +19,7 @@ Public Class frmmcm
     End Sub
 
     Sub Aggiungi()
-        Dim N As Long = 0
+        Dim N As Double = 0
         Dim Indice As Integer = 0
         Dim cf As String = ""
         Dim Stringa$ = ""
@@ -29,12 +29,13 @@ Public Class frmmcm
                 Stringa = Stringa & cf
             End If
         Next
-        N = Val(txtNumero.Text)
+        N = Val(Stringa)
 
         If N > 10000 Then
             MsgBox("Numeri non oltre il 10.000", vbCritical)
             Exit Sub
         End If
+        If N = 0 Then Exit Sub
         lbNumeri.Items.Add(N)
         txtNumero.Clear()
     End Sub
@@ -42,6 +43,7 @@ Public Class frmmcm
     Sub Azzera()
         lbNumeri.Items.Clear()
         lbFattori.Items.Clear()
+        Selezionato = -1
         txtNumero.Focus()
         TB1.Clear()
         TB2.Clear()
@@ -66,7 +68,7 @@ Public Class frmmcm
         Dim Stringa$ = ""
         Dim IndFattTrovato As Integer = 0
         Dim chk As Integer = 0
-        Dim Ris As Long = 0
+        Dim Ris As Numerics.BigInteger = 0
         Dim Mcm$ = ""
 
         QuantiNumeri = lbNumeri.Items.Count()
@@ -95,7 +97,7 @@ Public Class frmmcm
             Stringa$ = Stringa & NE(0, J).ToString & "^" & _
             NE(1, J).ToString & " * "
         Next
-        Stringa = Mid(Stringa, 1, Len(Stringa) - 3)
+        If Stringa <> "" Then Stringa = Mid(Stringa, 1, Len(Stringa) - 3)
         lbFattori.Items.Add(Stringa)
 
         For Ind = 2 To QuantiNumeri
@@ -122,7 +124,7 @@ Public Class frmmcm
                     esponenti(NumeroFattori) = NE(1, J)
                 End If
             Next
-            Stringa = Mid(Stringa, 1, Len(Stringa) - 3)
+            If Stringa <> "" Then Stringa = Mid(Stringa, 1, Len(Stringa) - 3)
             lbFattori.Items.Add(Stringa)
         Next
 
@@ -147,13 +149,13 @@ Public Class frmmcm
         For I = 1 To NumeroFattori
             If basi(I) > 0 Then
                 Mcm$ = Mcm$ & basi(I).ToString & "^" & esponenti(I).ToString & " * "
-                ' The ^ operator returns a Double, which is stored back into a Long. Continuing
-                ' the example, 2^2 * 3^2 = 36.
-                Ris = Ris * basi(I) ^ esponenti(I)
+                ' BigInteger keeps the product exact however large it grows. Continuing the
+                ' example, 2^2 * 3^2 = 36.
+                Ris = Ris * Numerics.BigInteger.Pow(basi(I), esponenti(I))
             End If
         Next
         Try
-            Mcm = Mid(Mcm, 1, Len(Mcm) - 2)
+            Mcm = Mid(Mcm, 1, Len(Mcm) - 3)
         Catch ex As Exception
             MsgBox(NumeroFattori)
         End Try
@@ -175,12 +177,13 @@ Public Class frmmcm
         If Selezionato = -1 Then Exit Sub
         Try
             lbNumeri.Items.RemoveAt(Selezionato)
-            ' Removes the matching factor row. Resetting to -1 stops a second click from removing
-            ' another row.
+            ' Removes the matching factor row. Resetting to -1, even when lbFattori lacks the row
+            ' before CALCOLA, stops a second click from removing another row.
             lbFattori.Items.RemoveAt(Selezionato)
-            Selezionato = -1
         Catch ex As Exception
 
+        Finally
+            Selezionato = -1
         End Try
     End Sub
 

@@ -2,7 +2,7 @@ Public Class frmPrimi
 
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
         Dim i As Integer
-        Dim quale As Long = 0
+        Dim quale As Double = 0
         i = 0
         ' Val reads only the leading digits: "12a" gives 12 and empty text gives 0.
         quale = Val(TextBox1.Text)
@@ -24,7 +24,7 @@ Public Class frmPrimi
 
     Private Sub EPrimo()
         Dim st As String
-        Dim quale As Long = 0
+        Dim quale As Double = 0
         Dim y As Boolean
         st = 0
         quale = Val(TextBox1.Text)

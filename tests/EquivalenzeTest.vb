@@ -18,6 +18,11 @@ Public Class EquivalenzeTest
                 Clic(f.lbUnita, 3)
                 Assert.Equal({"5", "50", "500", "5000", "50000", "500000", "5000000"}, Valori(f))
                 Assert.Equal(3, f.lbValori.SelectedIndex)
+
+                ' A point is read as the decimal point, as a comma is.
+                f.txtValore.Text = "0.5"
+                Clic(f.lbUnita, 3)
+                Assert.Equal({"0,5", "5", "50", "500", "5000", "50000", "500000"}, Valori(f))
             End Sub)
     End Sub
 

@@ -29,12 +29,19 @@ Public Class NumeriPrimiTest
                 Evento(f.txtNumero, "OnKeyDown", New KeyEventArgs(Keys.Enter))
                 f.btnCalcola.PerformClick()
                 Assert.Equal({"2^2 * 3^1", "2^1 * 3^2"}, f.lbFattori.Items.Cast(Of String))
-                Assert.Equal("2^1 * 3^1", f.TB2.Text.TrimEnd())
+                Assert.Equal("2^1 * 3^1", f.TB2.Text)
                 Assert.Equal("6", f.TB1.Text)
 
                 f.Button3.PerformClick()
                 Calcola(f.txtNumero, f.btnAggiungi, f.btnCalcola, "8", "9")
                 Assert.Equal("", f.TB2.Text)
+                Assert.Equal("1", f.TB1.Text)
+
+                ' Only the digits count, empty text adds nothing, and 1 has no factors.
+                f.Button3.PerformClick()
+                Calcola(f.txtNumero, f.btnAggiungi, f.btnCalcola, "-12", "", "1")
+                Assert.Equal({"12", "1"}, f.lbNumeri.Items.Cast(Of Object).Select(Function(n) n.ToString))
+                Assert.Equal({"2^2 * 3^1", ""}, f.lbFattori.Items.Cast(Of String))
                 Assert.Equal("1", f.TB1.Text)
             End Sub)
     End Sub
@@ -51,14 +58,21 @@ Public Class NumeriPrimiTest
                 Evento(f.txtNumero, "OnKeyDown", New KeyEventArgs(Keys.Enter))
                 f.btnCalcola.PerformClick()
                 Assert.Equal({"2^2 * 3^1", "2^1 * 3^2"}, f.lbFattori.Items.Cast(Of String))
-                Assert.Equal("2^2 * 3^2", f.TB2.Text.TrimEnd())
+                Assert.Equal("2^2 * 3^2", f.TB2.Text)
                 Assert.Equal("36", f.TB1.Text)
 
                 ' 25 seeds 5 first: the primes that 6 and 4 add are sorted in before it.
                 f.Button3.PerformClick()
                 Calcola(f.txtNumero, f.btnAggiungi, f.btnCalcola, "25", "6", "4")
-                Assert.Equal("2^2 * 3^1 * 5^2", f.TB2.Text.TrimEnd())
+                Assert.Equal("2^2 * 3^1 * 5^2", f.TB2.Text)
                 Assert.Equal("300", f.TB1.Text)
+
+                ' Letters add nothing, a 1 first or later has no factors, and five large primes
+                ' give a product beyond Long.
+                f.Button3.PerformClick()
+                Calcola(f.txtNumero, f.btnAggiungi, f.btnCalcola, "1", "abc", "-9973", "9967", "9949", "9941", "9931", "1")
+                Assert.Equal(7, f.lbNumeri.Items.Count)
+                Assert.Equal("97632129913824699689", f.TB1.Text)
             End Sub)
     End Sub
 
