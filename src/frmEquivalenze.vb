@@ -70,7 +70,7 @@ Partial Friend Class frmEquivalenze
         Application.EnableVisualStyles()
     End Sub
 
-    Private Sub frmCalcolatrice_Load(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Load
+    Private Sub frmEquivalenze_Load(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Load
         Dim i As Short
 
         For i = 0 To 9
@@ -538,7 +538,7 @@ L6:
         End If
 	End Sub
 
-	Private Sub frmCalcolatrice_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+	Private Sub frmEquivalenze_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
 	End Sub
 
 	Private Sub btnCopia1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCopia1.Click

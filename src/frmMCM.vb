@@ -8,7 +8,7 @@ Public Class frmmcm
     Dim QuantiNumeri As Integer
     Dim NumeroFattori As Integer = 1
 
-    Private Sub frmMCD_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmmcm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Azzera()
         ' Focus is set on the first tick, after the form is visible.
         Timer1.Enabled = True
