@@ -200,7 +200,7 @@ L6:
     End Sub
     Sub FormattaLeOre()
         Dim ta As Single = 0
-        Dim tb, tor, tmi, tsec As Integer
+        Dim tb, tgi, tor, tmi As Integer
         Select Case cbUnita.SelectedIndex
             Case 0
                 ' ta holds the value in hours. For example, 90 min becomes 1,5 and 5400 s also
@@ -230,16 +230,15 @@ L6:
         ' Assigning to an Integer rounds to the nearest whole second and fails above about 2,1
         ' billion seconds.
         tb = ValEqui(3)
-        tor = Int(ValEqui(0))
-        tb -= tor * 24 * 3600
-        ' As computed here, tmi holds whole hours and tsec whole minutes; tb ends as the leftover
-        ' seconds. For example, 1,5 h gives " 0 g  1 h  30'  0"".
-        tmi = Int(tb / 3600)
-        tb -= Int(tmi * 3600)
+        tgi = Int(ValEqui(0))
+        tb -= tgi * 24 * 3600
+        ' tb ends as the leftover seconds. For example, 1,5 h gives " 0 g  1 h  30'  0"".
+        tor = Int(tb / 3600)
+        tb -= tor * 3600
 
-        tsec = Int(tb / 60)
-        tb -= Int(tsec * 60)
-        txtTempo.Text = " " & tor.ToString & " g  " & tmi.ToString & " h  " & tsec.ToString & "'  " & tb.ToString & """"
+        tmi = Int(tb / 60)
+        tb -= tmi * 60
+        txtTempo.Text = " " & tgi.ToString & " g  " & tor.ToString & " h  " & tmi.ToString & "'  " & tb.ToString & """"
     End Sub
 	''' <summary>
 	''' n is a Single, so Double results keep only about seven significant digits. The output has at
