@@ -86,8 +86,8 @@ Public Class frmMCD
 
         Dim n, i, num, g, j As Integer
         Dim nn As Integer
-        Dim fre As String
-        Dim Risultato As Long, mot As String
+        Dim Stringa As String
+        Dim Risultato As Long, Mcd As String
 
         n = 0
         i = 0
@@ -114,25 +114,25 @@ Public Class frmMCD
         NumeriPrimi.TrovaFattori(Numeri(1))
 
         NumeroFattori = NumeriPrimi.quanti
-        fre = ""
+        Stringa = ""
         For i = 1 To NumeroFattori
             NumeriPrimi.basi(i) = NumeriPrimi.Ne(0, i)
             NumeriPrimi.esponenti(i) = NumeriPrimi.Ne(1, i)
-            fre = fre & NumeriPrimi.Ne(0, i).ToString & "^" & NumeriPrimi.Ne(1, i).ToString & " * "
+            Stringa = Stringa & NumeriPrimi.Ne(0, i).ToString & "^" & NumeriPrimi.Ne(1, i).ToString & " * "
         Next
-        If fre <> "" Then fre = Mid(fre, 1, Len(fre) - 3)
+        If Stringa <> "" Then Stringa = Mid(Stringa, 1, Len(Stringa) - 3)
         ' lbFattori gets one row per entry in lbNumeri order, so one index selects or removes
         ' both.
-        lbFattori.Items.Add(fre)
+        lbFattori.Items.Add(Stringa)
 
         For n = 2 To QuantiNumeri
 
-            fre = ""
+            Stringa = ""
 
             NumeriPrimi.TrovaFattori(Numeri(n))
 
             For i = 1 To NumeriPrimi.quanti
-                fre = fre & NumeriPrimi.Ne(0, i).ToString & "^" & NumeriPrimi.Ne(1, i).ToString & " * "
+                Stringa = Stringa & NumeriPrimi.Ne(0, i).ToString & "^" & NumeriPrimi.Ne(1, i).ToString & " * "
             Next
 
             ' Only primes of the first number can be common, so only its NumeroFattori slots are
@@ -156,29 +156,29 @@ Public Class frmMCD
                 End If
             Next
 
-            If fre <> "" Then fre = Mid(fre, 1, Len(fre) - 3)
-            lbFattori.Items.Add(fre)
+            If Stringa <> "" Then Stringa = Mid(Stringa, 1, Len(Stringa) - 3)
+            lbFattori.Items.Add(Stringa)
         Next
 
-        mot = ""
+        Mcd = ""
         Risultato = 1
 
         For nn = 1 To NumeroFattori
             If NumeriPrimi.basi(nn) > 0 Then
-                mot = mot & NumeriPrimi.basi(nn).ToString & "^" & NumeriPrimi.esponenti(nn).ToString & " * "
+                Mcd = Mcd & NumeriPrimi.basi(nn).ToString & "^" & NumeriPrimi.esponenti(nn).ToString & " * "
                 Risultato = Risultato * (NumeriPrimi.basi(nn) ^ NumeriPrimi.esponenti(nn))
             End If
         Next
 
         Try
-            ' Drops the trailing " * ". When no prime is shared, mot is empty, Mid throws, the
-            ' catch leaves mot empty and Risultato stays 1.
-            mot = Mid(mot, 1, Len(mot) - 3)
+            ' Drops the trailing " * ". When no prime is shared, Mcd is empty, Mid throws, the
+            ' catch leaves Mcd empty and Risultato stays 1.
+            Mcd = Mid(Mcd, 1, Len(Mcd) - 3)
         Catch ex As Exception
 
         End Try
 
-        Me.TB2.Text = mot
+        Me.TB2.Text = Mcd
         Me.TB1.Text = Risultato.ToString
 
     End Sub
