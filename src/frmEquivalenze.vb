@@ -86,7 +86,6 @@ Partial Friend Class frmEquivalenze
         Me.Height = 400
     End Sub
 	Function MettiDecimali(ByVal n As String) As String
-        Dim tmp As String = n
         Return n
 	End Function
 	Private Sub lbUnita_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lbUnita.Click
@@ -108,7 +107,7 @@ Partial Friend Class frmEquivalenze
 			ReDim ValEqui(lbUnita.Items.Count - 1) 'dimensiona l'array
 			FormattaLeOre2()
 		End If
-		' From here on, any failure, such as text CSng cannot parse or too many seconds in
+		' From here on, any failure, such as text Single.Parse cannot read or too many seconds in
 		' FormattaLeOre, shows a message box instead of raising an exception.
 		On Error GoTo L6
 		c1 = 0
@@ -179,7 +178,6 @@ Partial Friend Class frmEquivalenze
             lbValori.Items(c1) = Formattato(ValEqui(c1))
         Next
 
-        If Not txtValore.Visible Then lbValori.SelectedIndex = lbUnita.SelectedIndex
         lbValori.SelectedIndex = lbUnita.SelectedIndex
         Exit Sub
 L6:
@@ -245,7 +243,7 @@ L6:
 	''' most six decimals and always uses a comma; for example, 0,0000001 shows as "0".
 	''' </summary>
 	Function Formattato(ByVal n As Single) As String
-        Dim tmp As String = Format(n, "#0.######").ToString
+        Dim tmp As String = Format(n, "#0.######")
         tmp = tmp.Replace(".", ",")
 
         Return tmp
@@ -623,23 +621,17 @@ L6:
     Private Sub lbUnita_DrawItem(ByVal sender As Object, ByVal e As System.Windows.Forms.DrawItemEventArgs) Handles lbUnita.DrawItem
 
         ' Draw the background of the ListBox control for each item.
-        ' Create a new Brush and initialize to a Black colored brush
-        ' by default.
         e.DrawBackground()
-        Dim myBrush As Brush = Brushes.Black
 
         ' Determine the color of the brush to draw each item based on 
         ' the index of the item to draw.
-        Dim col As New Color()
         ' Even rows are green and odd rows use the default background. The selection is filled
         ' afterwards, so it covers the stripe. lbValori uses the same scheme so the two lists read
         ' as one table.
         Select Case (e.Index Mod 2)
             ' Row 0.
             Case 0
-                col = Color.LightGreen
-
-                Using pennello As New SolidBrush(col)
+                Using pennello As New SolidBrush(Color.LightGreen)
                     e.Graphics.FillRectangle(pennello, e.Bounds)
                 End Using
 
@@ -666,20 +658,14 @@ L6:
     Private Sub lbValori_DrawItem(ByVal sender As Object, ByVal e As System.Windows.Forms.DrawItemEventArgs) Handles lbValori.DrawItem
 
         ' Draw the background of the ListBox control for each item.
-        ' Create a new Brush and initialize to a Black colored brush
-        ' by default.
         e.DrawBackground()
-        Dim myBrush As Brush = Brushes.Black
 
         ' Determine the color of the brush to draw each item based on 
         ' the index of the item to draw.
-        Dim col As New Color()
         Select Case (e.Index Mod 2)
             ' Row 0.
             Case 0
-                col = Color.LightGreen
-
-                Using pennello As New SolidBrush(col)
+                Using pennello As New SolidBrush(Color.LightGreen)
                     e.Graphics.FillRectangle(pennello, e.Bounds)
                 End Using
 

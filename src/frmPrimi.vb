@@ -26,7 +26,6 @@ Public Class frmPrimi
         Dim st As String
         Dim quale As Double = 0
         Dim y As Boolean
-        st = 0
         quale = Val(TextBox1.Text)
 
         If quale > 10000 Then
